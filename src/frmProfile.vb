@@ -37,7 +37,7 @@ Public Class frmProfile
         SaveFileDialog.ShowDialog()
 
         'Closed Dialog box
-        If IsEmpty(SaveFileDialog.FileName) = True Then
+        If mString.IsEmpty(SaveFileDialog.FileName) = True Then
             Exit Sub
         End If
 
@@ -222,7 +222,7 @@ Public Class frmProfile
         Dim s_IO As String
 
         'Check for valid name
-        If IsEmpty(s_FirstName & s_LastName & s_Organization) = True Then
+        If mString.IsEmpty(s_FirstName & s_LastName & s_Organization) = True Then
             MsgBox("Please enter a valid name!", MsgBoxStyle.Critical, "Error!")
             Exit Sub
         End If

@@ -125,4 +125,22 @@ Partial Module mFile
         End If
     End Function
 
+    Public Function Exists(ByVal Filename As String) As Boolean
+        Return System.IO.File.Exists(Filename)
+    End Function
+
+    ''' <summary>
+    ''' Deletes the file. A file that isn't there is left as it is.
+    ''' </summary>
+    Public Sub Delete(ByVal Filename As String)
+        System.IO.File.Delete(Filename)
+    End Sub
+
+    ''' <summary>
+    ''' Creates the folder, and any folder above it, unless it is already there.
+    ''' </summary>
+    Public Sub Create(ByVal Folder As String)
+        System.IO.Directory.CreateDirectory(Folder)
+    End Sub
+
 End Module

@@ -158,4 +158,29 @@ Module mString
 	
 	End Function
     
+	' The field reader: Sequential_Get_Field_String is the "^"-separated text to read, and each
+	' call to Sequential_Get_Field returns its next field, from the first on.
+	Private a_Fields() As String
+	Private i_NextField As Integer
+	
+	Public WriteOnly Property Sequential_Get_Field_String() As String
+		Set(ByVal Value As String)
+			a_Fields = Split(Value, "^")
+			i_NextField = 0
+		End Set
+	End Property
+	
+	Public Function Sequential_Get_Field() As String
+		i_NextField = i_NextField + 1
+		Return a_Fields(i_NextField - 1)
+	End Function
+	
+	''' <summary>
+	''' The number of "^"-separated fields: "a^^b" has three, and an empty text has none.
+	''' </summary>
+	Public Function Get_FieldCount(ByVal sText As String) As Integer
+		If sText = String.Empty Then Return 0
+		Return Len(sText) - Len(Replace(sText, "^", "")) + 1
+	End Function
+	
 End Module

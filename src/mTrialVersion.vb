@@ -66,12 +66,12 @@ Partial Module mTrialVersion
 		ReDim sLine(9)
 		lTotalFields = Get_FieldCount(sInvalue)
 		Sequential_Get_Field_String = sInvalue
-		' Only the third field holds the timed count, so reading stops there.
+		' Only the third field holds the timed count, before its first "|", so reading stops there.
 		For lCount = 1 To lTotalFields
 			sLine(lCount) = Sequential_Get_Field
 			Select Case lCount
 				Case 3
-					lReturn = sLine(lCount)
+					lReturn = Split(sLine(lCount), "|")(0)
 					Exit For
 			End Select
 		Next 
@@ -198,14 +198,16 @@ Partial Module mTrialVersion
 		sUpCount = GetSetting(sAPP_NAME, sSEC_NAME, s_RegUpName, "")
 		' A first digit of "0" would give a count shorter than three characters, which the length
 		' check below rejects. Such a value is dropped and a fresh random start count is made
-		' instead. A start count therefore always lies between 100 and 999.
+		' instead. So is a new count whose limit (count plus the free starts) would pass 999,
+		' since the limit is stored as three digits. A new start count therefore lies between 100
+		' and 980.
 		Do 
 			If sUpCount = vbNullString Then
 				sUpCount = Initalize_CountUpVer2008
 				b_UpCreated = True
 			End If
 			sFromReg = RetrieveUpCount(sUpCount)
-			If Left(sFromReg, 1) = "0" Then
+			If Left(sFromReg, 1) = "0" Or (b_UpCreated And Val(sFromReg) + i_NumberOfFreeStartUps > 999) Then
 				sUpCount = ""
 			Else 
 				Exit Do
@@ -458,6 +460,14 @@ Partial Module mTrialVersion
 		OutFile.Close()
 		WebFile.Close()
 	End Function
+	
+	Private Function File_Exists(ByVal Filename As String) As Boolean
+		Return System.IO.File.Exists(Filename)
+	End Function
+	
+	Private Sub File_Delete(ByVal Filename As String)
+		System.IO.File.Delete(Filename)
+	End Sub
 	
 	Private Function File_Read(ByVal Filename As String)
 		Dim front As String

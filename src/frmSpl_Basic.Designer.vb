@@ -120,7 +120,7 @@ Partial Public Class frmSpl_Basic
         Me.lblBasic.LinkColor = System.Drawing.Color.Olive
         Me.lblBasic.Location = New System.Drawing.Point(112, 80)
         Me.lblBasic.Name = "lblBasic"
-        Me.lblBasic.Size = New System.Drawing.Size(176, 11)
+        Me.lblBasic.Size = New System.Drawing.Size(176, 16)
         Me.lblBasic.TabIndex = 7
         Me.lblBasic.TabStop = True
         Me.lblBasic.Text = "Continue to use Free Version"

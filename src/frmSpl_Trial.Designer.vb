@@ -129,7 +129,7 @@ Partial Class frmSpl_Trial
         Me.lblBasic.LinkColor = System.Drawing.Color.Olive
         Me.lblBasic.Location = New System.Drawing.Point(120, 104)
         Me.lblBasic.Name = "lblBasic"
-        Me.lblBasic.Size = New System.Drawing.Size(176, 11)
+        Me.lblBasic.Size = New System.Drawing.Size(176, 16)
         Me.lblBasic.TabIndex = 7
         Me.lblBasic.TabStop = True
         Me.lblBasic.Text = "Use Basic Version"

@@ -189,7 +189,7 @@ Partial Module Birthdays
         ' The note file is deleted before the shift below, because afterwards this index holds the
         ' next record's names. Individuals ("I") use first plus last name, and all others use the
         ' organisation name.
-        Delete(PROGRAM.Directory & "notes\" & ReadProfile & ".txt")
+        Delete(PROGRAM.Directory & "notes\" & String.Join("_", ReadProfile.Split(IO.Path.GetInvalidFileNameChars())) & ".txt")
 
         If RecordIndex = BIR_DIAG.UBound Then
         Else

@@ -116,6 +116,9 @@ Public Class frmMain
         '-------------------------
         'Retrieve preferences set before exit
         cboMonth_1.SelectedIndex = CInt(GetSetting("Jalveto", "AgeCalcMaster", "cboMonth_1", "0"))
+        ' The day list is rebuilt for the restored month, so the saved day below is found in it.
+        cboDay_1.Items.Clear()
+        PopulateWithNumerics(cboDay_1, 1, DaysInMonth(cboMonth_1.SelectedIndex + 1), True)
         cboDay_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cboDay_1", "1")
         cboYear_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cboYear_1", SystemYear())
         cbo_AD_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cbo_AD_1", "AD")
@@ -299,6 +302,7 @@ CalcErr:
         Dim a_AD() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
         Dim a_Bold() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
         Dim i_Days As Integer
+        Dim i_YearDays As Integer
         Dim s_Name As String
         Dim s_SysDate As String
         Dim s_BirthDate As String
@@ -337,6 +341,9 @@ CalcErr:
             s_BirthDate = Birthdays.BIRD(i).DateMonth_Number & "/" & Birthdays.BIRD(i).DateDay & "/" & s_ProfileYear
             'Compare the two dates and get number of days apart
             i_Days = DaysApart(s_SysDate, s_BirthDate)
+            ' The days since the last birthday are the year from it to the next one (366 days when
+            ' it holds a February 29) less the days still to come.
+            i_YearDays = DaysApart(Birthdays.BIRD(i).DateMonth_Number & "/" & Birthdays.BIRD(i).DateDay & "/" & (CInt(s_ProfileYear) - 1), s_BirthDate)
 
             'get name
             If Birthdays.BIRD(i).Name_IO = "I" Then
@@ -363,12 +370,12 @@ CalcErr:
                 a_AD2(n) = Birthdays.BIRD(i).DateAD
                 a_Bold2(n) = Birthdays.BIRD(i).DisplayType
 
-            ElseIf (365 - i_Days) <= CInt(cboDays.Text) Then
+            ElseIf (i_YearDays - i_Days) <= CInt(cboDays.Text) Then
                 j += 1
                 a_Name(j) = s_Name
                 a_Date(j) = Birthdays.BIRD(i).DateMonth_Number & "/" & Birthdays.BIRD(i).DateDay
                 a_Available(j) = ""
-                a_Days(j) = CStr(365 - i_Days)
+                a_Days(j) = CStr(i_YearDays - i_Days)
                 a_Year(j) = Birthdays.BIRD(i).DateYear
                 a_Month(j) = Birthdays.BIRD(i).DateMonth_Number
                 a_Day(j) = Birthdays.BIRD(i).DateDay
@@ -533,6 +540,7 @@ CalcErr:
                 cboMonth_1.SelectedIndex = CInt(Birthdays.BIRD(m).DateMonth_Number - 1)
                 cboDay_1.Text = Birthdays.BIRD(m).DateDay
                 cboYear_1.Text = Birthdays.BIRD(m).DateYear
+                cbo_AD_1.Text = Birthdays.BIRD(m).DateAD
 
                 '-------------------------
                 s_Result = CalculateAge(CInt(cboYear_1.Text), cboMonth_1.SelectedIndex + 1, CInt(cboDay_1.Text), cbo_AD_1.Text, CInt(cboYear_2.Text), cboMonth_2.SelectedIndex + 1, CInt(cboDay_2.Text), False)
@@ -594,6 +602,8 @@ CalcErr:
             ' The timer is disabled first, so this call skips the e.Cancel line, which would fail
             ' on the Nothing passed as e. b_Dispose is still False at this point.
             frmMain_FormClosing(sender, Nothing)
+            ' Dispose raises no closing events, so the preferences are saved here.
+            frmMain_Basic_Closing(sender, Nothing)
 
 
             ' This is set before Dispose so the closing handler and btnProfiles_Click see the form

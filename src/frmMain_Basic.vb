@@ -27,7 +27,7 @@ Public Class frmMain_Basic
 
 
         ' This must be set before any month index is assigned so both month handlers skip their
-        ' rebuild.
+        ' rebuild; the birth month's day list is rebuilt below once it is restored.
         b_FormLoading = True
         'Populate months combo with names
         With Me.cboMonth_1
@@ -86,6 +86,9 @@ Public Class frmMain_Basic
         ' These keys must match the ones written in the Closing handler. The month is stored as
         ' its index, with 0 as the default.
         Me.cboMonth_1.SelectedIndex = CInt(GetSetting("Jalveto", "AgeCalcMaster", "cboMonth_1", CStr(0)))
+        ' The day list is rebuilt for the restored month, so the saved day below is found in it.
+        Me.cboDay_1.Items.Clear()
+        mCombobox.PopulateWithNumerics(Me.cboDay_1, 1, CInt(mDateTime.DaysInMonth(Me.cboMonth_1.SelectedIndex + 1)), True)
         Me.cboDay_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cboDay_1", CStr(1))
         Me.cboYear_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cboYear_1", mDateTime.SystemYear())
         Me.cbo_AD_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cbo_AD_1", "AD")
@@ -130,7 +133,7 @@ ErrorHandler:
 
     Private Sub cboMonth_1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMonth_1.SelectedIndexChanged
         ' Load sets the month index, which fires this handler. The flag skips the rebuild while
-        ' the day lists still hold the current month's days and saved values are being applied.
+        ' saved values are being applied; Load rebuilds the birth day list itself.
         If Me.b_FormLoading = True Then Exit Sub
 
         ' The day list starts at 1, so index + 1 is the day number. For example, day 31 with a

@@ -34,7 +34,7 @@ Public Class frmProfile
         ' The last export path is kept in the VB application settings. The first export starts
         ' with an empty name.
         SaveFileDialog.FileName = GetSetting("Jalveto", "AgeCalcMaster", "SaveFileLocation", "")
-        SaveFileDialog.ShowDialog()
+        If SaveFileDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
         'Closed Dialog box
         If mString.IsEmpty(SaveFileDialog.FileName) = True Then
@@ -100,6 +100,9 @@ Public Class frmProfile
             'DATE OF BIRTH
             'Month
             cboMonth_1.SelectedIndex = CInt(BIRD(n_RecordNumber).DateMonth_Number) - 1
+            ' The day list is rebuilt for the record's month, so that its day is found in it.
+            cboDay_1.Items.Clear()
+            PopulateWithNumerics(cboDay_1, 1, DaysInMonth(cboMonth_1.SelectedIndex + 1), True)
             'Day
             cboDay_1.Text = BIRD(n_RecordNumber).DateDay
             'Year
@@ -138,7 +141,7 @@ Public Class frmProfile
 
             'NOTES
             'Read notes from directory
-            txtNotes.Text = Read(PROGRAM.Directory & "notes\" & s_Name & ".txt")
+            txtNotes.Text = Read(PROGRAM.Directory & "notes\" & String.Join("_", s_Name.Split(IO.Path.GetInvalidFileNameChars())) & ".txt")
 
         End If
 
@@ -233,12 +236,12 @@ Public Class frmProfile
             ' The "I | " or "O | " prefix is part of the key that RecordExists matches. Because
             ' the list box is sorted, all individuals also come before all organizations.
             s_Name = "I | " & s_FirstName & " " & s_LastName
-            s_NotesName = s_FirstName & s_LastName
+            s_NotesName = Trim(s_FirstName) & Trim(s_LastName)
 
         ElseIf optOrganization.Checked = True Then
             s_IO = "O"
             s_Name = "O | " & s_Organization
-            s_NotesName = s_Organization
+            s_NotesName = Trim(s_Organization)
         End If
 
         s_RecordNumber = RecordExists(s_Name, True)
@@ -297,7 +300,8 @@ Public Class frmProfile
 
         'NOTES
         Create(PROGRAM.Directory & "notes\") 'Create a direcotry named notes
-        Save(PROGRAM.Directory & "notes\" & s_NotesName & ".txt", txtNotes.Text)
+        ' A character that a file name can't hold, such as a slash, is written as "_".
+        Save(PROGRAM.Directory & "notes\" & String.Join("_", s_NotesName.Split(IO.Path.GetInvalidFileNameChars())) & ".txt", txtNotes.Text)
 
         'Populate listbox
         Populate_Listbox()
@@ -440,6 +444,8 @@ Public Class frmProfile
 
         'Month
         cboMonth_1.SelectedIndex = SystemMonth(False) - 1
+        cboDay_1.Items.Clear()
+        PopulateWithNumerics(cboDay_1, 1, DaysInMonth(SystemMonth(False)), True)
 
         'Day
         cboDay_1.Text = SystemDay()

@@ -411,9 +411,9 @@ Module mDateTime
                         Case 1, 3, 5, 7, 8, 10, 12
 
                             ' The first step counts only the length minus the old second
-                            ' field. Later steps add full lengths, with 2 always counted as
-                            ' 28. For example, "3/10/2020" to "5/4/2020" gives (31 - 10) + 30
-                            ' + 4 = 55.
+                            ' field. Later steps add full lengths, with 2 counted as 29 in a
+                            ' leap year and 28 otherwise. For example, "3/10/2020" to
+                            ' "5/4/2020" gives (31 - 10) + 30 + 4 = 55.
                             If bFirstRun = False Then
                                 iTotalDays = iTotalDays + 31
                             Else
@@ -422,9 +422,9 @@ Module mDateTime
                             End If
                         Case 2
                             If bFirstRun = False Then
-                                iTotalDays = iTotalDays + 28
+                                iTotalDays = iTotalDays + IIf(Date.IsLeapYear(i_Year), 29, 28)
                             Else
-                                iTotalDays = 28 - OldMonth
+                                iTotalDays = IIf(Date.IsLeapYear(i_Year), 29, 28) - OldMonth
                                 bFirstRun = False
                             End If
                         Case 4, 6, 9, 11

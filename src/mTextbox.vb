@@ -4,9 +4,9 @@ Module mTextbox
 	Dim MyControl As Control
 	' Only the form's top-level controls are searched, not those inside panels or group boxes.
 	For Each MyControl In o_Form.Controls
-		If TypeOf (MyControl) Is TextBox And MyControl.Name = s_Name Then Exit For
+		If TypeOf (MyControl) Is TextBox And MyControl.Name = s_Name Then Return MyControl
 	Next
-	Return MyControl
+	Return Nothing
 	End Function
 	
 	Public Function HighlightText(TextBox)

@@ -51,6 +51,7 @@ Public Class BirthdayListTests
         AddProfile("Ann", "Lee", Today.Month, Today.Day, 1990, "R")
         Using f As New frmMain
             f.Show()
+            f.cbo_AD_1.Text = "BC"
             ClickGridRow(f.MSFlexgrid, 1)
             Assert.Equal({Today.Month - 1, CStr(Today.Day), "1990"},
                          {CObj(f.cboMonth_1.SelectedIndex), f.cboDay_1.Text, f.cboYear_1.Text})

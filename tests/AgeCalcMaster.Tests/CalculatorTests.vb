@@ -16,6 +16,8 @@ Public Class CalculatorTests
         Assert.Equal(55, DaysApart("3/10/2020", "5/4/2020"))
         Assert.Equal(19, DaysApart("12/15/2026", "1/3/2027"))
         Assert.Equal(0, DaysApart("12/15/2026", "12/15/2026"))
+        ' February has its 29th day in a leap year.
+        Assert.Equal(24, DaysApart("2/10/2028", "3/5/2028"))
     End Sub
 
     <Fact>
@@ -48,12 +50,16 @@ Public Class CalculatorTests
             Assert.Equal({0, "1", SystemYear(), "AD", ""},
                          {CObj(f.cboMonth_1.SelectedIndex), f.cboDay_1.Text, f.cboYear_1.Text, f.cbo_AD_1.Text, f.txtDisplay.Text})
 
-            f.cboMonth_1.SelectedIndex = 6 : f.cboDay_1.Text = "4" : f.cboYear_1.Text = "1976" : f.cboDays.Text = "30"
+            Assert.Null(PassControl(f, "txtNone"))
+
+            f.cboMonth_1.SelectedIndex = OtherLengthMonth() : f.cboDay_1.Text = "4" : f.cboYear_1.Text = "1976" : f.cboDays.Text = "30"
             f.Close()
         End Using
         Using f As New frmMain
             f.Show()
-            Assert.Equal({6, "4", "1976", "30"}, {CObj(f.cboMonth_1.SelectedIndex), f.cboDay_1.Text, f.cboYear_1.Text, f.cboDays.Text})
+            Assert.Equal({OtherLengthMonth(), "4", "1976", "30"}, {CObj(f.cboMonth_1.SelectedIndex), f.cboDay_1.Text, f.cboYear_1.Text, f.cboDays.Text})
+            ' The day list follows the restored month, not the current one.
+            Assert.Equal(CInt(DaysInMonth(OtherLengthMonth() + 1)), f.cboDay_1.Items.Count)
         End Using
     End Sub
 
@@ -68,12 +74,13 @@ Public Class CalculatorTests
 
             f.cboYear_1.Text = "2030"
             Assert.Equal("Date Error!", Answer(Sub() f.btnCalculator.PerformClick(), DialogResult.OK))
-            f.cboYear_1.Text = "1999"
+            f.cboMonth_1.SelectedIndex = OtherLengthMonth() : f.cboYear_1.Text = "1999"
             f.Close()
         End Using
         Using f As New frmMain_Basic
             f.Show()
-            Assert.Equal({11, "20", "1999"}, {CObj(f.cboMonth_1.SelectedIndex), f.cboDay_1.Text, f.cboYear_1.Text})
+            Assert.Equal({OtherLengthMonth(), "20", "1999"}, {CObj(f.cboMonth_1.SelectedIndex), f.cboDay_1.Text, f.cboYear_1.Text})
+            Assert.Equal(CInt(DaysInMonth(OtherLengthMonth() + 1)), f.cboDay_1.Items.Count)
         End Using
     End Sub
 

@@ -9,7 +9,7 @@ Public Class ProfileTests
     <Fact>
     Sub ProfilesBook_AddsSelectsUpdatesAndDeletes_AndAsksBeforeDeletingAll()
         NewDataFolder()
-        AddProfile("Zed", "Last", 1, 2, 1950, "R")
+        AddProfile("Zed", "Last", OtherLengthMonth() + 1, 2, 1950, "R")
         Using f As New frmProfile
             f.Show()
             Click(f.lblAdd)
@@ -35,6 +35,11 @@ Public Class ProfileTests
             Assert.Equal("Error!", Answer(Sub() Click(f.lblSave), DialogResult.OK))
             Assert.Equal(2, f.lstBirthday.Items.Count)
 
+            ' The day list follows the selected profile's month, and then the current month again.
+            f.lstBirthday.SelectedItem = "I | Zed Last"
+            Assert.Equal(CInt(DaysInMonth(OtherLengthMonth() + 1)), f.cboDay_1.Items.Count)
+            Click(f.lblAdd)
+            Assert.Equal(CInt(DaysInMonth(Today.Month)), f.cboDay_1.Items.Count)
             f.lstBirthday.SelectedItem = "I | Zed Last"
             Click(f.lblDelete)
             Assert.Equal({"I | Ann Lee"}, Listed(f))
@@ -48,18 +53,22 @@ Public Class ProfileTests
 
     <Fact>
     Sub SavedProfiles_LoadBackAtTheNextStart_WithTheirNotes()
-        NewDataFolder()
+        Dim dir = NewDataFolder()
         Using f As New frmProfile
             f.Show()
             f.optOrganization.Checked = True
             f.txtOrganization.Text = "Acme" : f.cboMonth_1.SelectedIndex = 4 : f.cboDay_1.Text = "9" : f.cboYear_1.Text = "1901"
             f.optBoldHighlight.Checked = True : f.txtCity.Text = "Springfield" : f.txtZip.Text = "12345" : f.txtNotes.Text = "Founded"
             Click(f.lblSave)
+            ' Names with spaces round them, or a slash, keep their notes too.
+            Click(f.lblAdd)
+            f.txtFirst.Text = " Bo" : f.txtLast.Text = "R/S " : f.txtNotes.Text = "Quiet"
+            Click(f.lblSave)
         End Using
 
         BIR_DIAG.UBound = 0
         LoadData()
-        Assert.Equal(1, BIR_DIAG.UBound)
+        Assert.Equal(2, BIR_DIAG.UBound)
         With BIRD(1)
             Assert.Equal({"O | Acme", "Acme", "5", "9", "1901", "AD", "BH", "Springfield", "12345"},
                          {.Display, .Name_Organization, .DateMonth_Number, .DateDay, .DateYear, .DateAD, .DisplayType, .Contact_City, .Contact_Zip})
@@ -68,7 +77,12 @@ Public Class ProfileTests
             f.Show()
             f.lstBirthday.SelectedItem = "O | Acme"
             Assert.Equal("Founded", f.txtNotes.Text)
+            f.lstBirthday.SelectedItem = "I |  Bo R/S "
+            Assert.Equal("Quiet", f.txtNotes.Text)
+            Click(f.lblDelete)
+            Assert.Equal(1, f.lstBirthday.Items.Count)
         End Using
+        Assert.Equal({"Founded"}, Directory.GetFiles(dir, "*.txt", SearchOption.AllDirectories).Select(AddressOf File.ReadAllText))
     End Sub
 
     <Fact>
@@ -94,6 +108,14 @@ Public Class ProfileTests
         Dim text = File.ReadAllText(dir & "ann.txt")
         Assert.Contains("Name: Ann Lee" & vbNewLine & "DOB: 3/14/1990 AD", text)
         Assert.EndsWith("Notes" & vbNewLine & "Likes tea", text)
+
+        ' Cancel in the save dialog writes nothing.
+        File.WriteAllText(dir & "ann.txt", "kept")
+        Using f As New frmProfile
+            f.Show()
+            Answer(Sub() f.btnText.PerformClick(), DialogResult.Cancel)
+        End Using
+        Assert.Equal("kept", File.ReadAllText(dir & "ann.txt"))
     End Sub
 
 End Class

@@ -68,8 +68,10 @@ Public Class StartTests
             Assert.Matches("\[Timed Version \d seconds\]", f.Text)
             f.Close()
             Assert.False(f.IsDisposed)
+            f.cboYear_1.Text = "1977"
             Pump(3000)
             Assert.True(f.IsDisposed)
+            Assert.Equal("1977", GetSetting("Jalveto", "AgeCalcMaster", "cboYear_1"))
         Finally
             gb_TimedVersion = False
             mTrialVersion.gi_TrialSeconds = 80

@@ -26,7 +26,8 @@ Friend Module UI
     End Sub
 
     ''' <summary>
-    ''' Runs an action that opens a modal dialog, answers the dialog, and returns its caption.
+    ''' Runs an action that opens a modal dialog, answers the dialog (OK through its accept button,
+    ''' which a file dialog needs), and returns its caption.
     ''' </summary>
     Function Answer(ByVal action As Action, ByVal result As DialogResult) As String
         Dim before = Application.OpenForms.Cast(Of Form).ToList()
@@ -37,7 +38,11 @@ Friend Module UI
                                        If Not before.Contains(f) Then
                                            timer.Stop()
                                            caption = f.Text
-                                           f.DialogResult = result
+                                           If result = DialogResult.OK AndAlso f.AcceptButton IsNot Nothing Then
+                                               f.AcceptButton.PerformClick()
+                                           Else
+                                               f.DialogResult = result
+                                           End If
                                            Exit For
                                        End If
                                    Next
@@ -91,6 +96,13 @@ Friend Module UI
             Threading.Thread.Sleep(20)
         Loop
         Return File.ReadAllText(s_OpenerLog).TrimEnd()
+    End Function
+
+    ''' <summary>
+    ''' The list index of a month whose length differs from the current month's.
+    ''' </summary>
+    Function OtherLengthMonth() As Integer
+        Return If(Today.Month = 2, 3, 1)
     End Function
 
     Function NewFolder() As String

@@ -189,7 +189,7 @@ Partial Module Birthdays
         ' The note file is deleted before the shift below, because afterwards this index holds the
         ' next record's names. Individuals ("I") use first plus last name, and all others use the
         ' organisation name.
-        Delete(PROGRAM.Directory & "notes\" & String.Join("_", ReadProfile.Split(IO.Path.GetInvalidFileNameChars())) & ".txt")
+        Delete(NotesFile(ReadProfile))
 
         If RecordIndex = BIR_DIAG.UBound Then
         Else
@@ -243,6 +243,14 @@ Partial Module Birthdays
         Next
 
         Return -1
+    End Function
+
+    ''' <summary>
+    ''' The notes file of a profile. A character that a file name can't hold, such as a slash, is
+    ''' written as "_", so the file stays in the notes folder.
+    ''' </summary>
+    Function NotesFile(ByVal s_Name As String) As String
+        Return PROGRAM.Directory & "notes\" & String.Join("_", s_Name.Split(IO.Path.GetInvalidFileNameChars())) & ".txt"
     End Function
 
 End Module

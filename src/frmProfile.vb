@@ -141,7 +141,7 @@ Public Class frmProfile
 
             'NOTES
             'Read notes from directory
-            txtNotes.Text = Read(PROGRAM.Directory & "notes\" & String.Join("_", s_Name.Split(IO.Path.GetInvalidFileNameChars())) & ".txt")
+            txtNotes.Text = Read(NotesFile(s_Name))
 
         End If
 
@@ -300,8 +300,7 @@ Public Class frmProfile
 
         'NOTES
         Create(PROGRAM.Directory & "notes\") 'Create a direcotry named notes
-        ' A character that a file name can't hold, such as a slash, is written as "_".
-        Save(PROGRAM.Directory & "notes\" & String.Join("_", s_NotesName.Split(IO.Path.GetInvalidFileNameChars())) & ".txt", txtNotes.Text)
+        Save(NotesFile(s_NotesName), txtNotes.Text)
 
         'Populate listbox
         Populate_Listbox()

@@ -422,9 +422,9 @@ Module mDateTime
                             End If
                         Case 2
                             If bFirstRun = False Then
-                                iTotalDays = iTotalDays + IIf(Date.IsLeapYear(i_Year), 29, 28)
+                                iTotalDays = iTotalDays + Date.DaysInMonth(i_Year, 2)
                             Else
-                                iTotalDays = IIf(Date.IsLeapYear(i_Year), 29, 28) - OldMonth
+                                iTotalDays = Date.DaysInMonth(i_Year, 2) - OldMonth
                                 bFirstRun = False
                             End If
                         Case 4, 6, 9, 11

@@ -45,7 +45,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub frmMain_Basic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Stops the month handlers from rebuilding the day lists while saved values are put back.
         b_FormLoading = True
@@ -231,7 +231,7 @@ CalcErr:
 
     End Sub
 
-    Private Sub frmMain_Basic_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub frmMain_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
 
         '-------------------------
         'Save preferences  
@@ -275,7 +275,7 @@ CalcErr:
 
         ' Disabled first so the load runs once each time this timer is started.
         tmrLoad.Enabled = False
-        frmMain_Basic_Load(sender, e)
+        frmMain_Load(sender, e)
 
     End Sub
 
@@ -603,7 +603,7 @@ CalcErr:
             ' on the Nothing passed as e. b_Dispose is still False at this point.
             frmMain_FormClosing(sender, Nothing)
             ' Dispose raises no closing events, so the preferences are saved here.
-            frmMain_Basic_Closing(sender, Nothing)
+            frmMain_Closing(sender, Nothing)
 
 
             ' This is set before Dispose so the closing handler and btnProfiles_Click see the form

@@ -52,7 +52,7 @@ Public Class frmProfile
 
     End Sub
 
-    Private Sub ListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstBirthday.SelectedIndexChanged
+    Private Sub lstBirthday_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstBirthday.SelectedIndexChanged
 
         Dim s_RecordNumber As Object
         Dim s_Name As String

@@ -39,7 +39,7 @@ Public Class frmSpl_Pro
 
     End Sub
 
-    Private Sub frmSplash_Closing(
+    Private Sub frmSpl_Pro_Closing(
     ByVal sender As Object,
     ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 

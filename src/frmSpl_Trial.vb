@@ -11,7 +11,7 @@ Public Class frmSpl_Trial
         mBrowser._Open("http://www.vendor.example")
     End Sub
 
-    Private Sub lblActivate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblTry.LinkClicked
+    Private Sub lblTry_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblTry.LinkClicked
         gb_UserChoseToUsePRO = True
         gb_UserChoseToUseFree = False
         Me.Close()

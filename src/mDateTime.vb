@@ -209,11 +209,11 @@ Module mDateTime
     End Function
 
     Public Function SystemTime_Second() As String
-        Dim i_Minute As String
+        Dim i_Second As String
 
-        i_Minute = TimeString
+        i_Second = TimeString
 
-        SystemTime_Second = Right(i_Minute, 2)
+        SystemTime_Second = Right(i_Second, 2)
 
     End Function
 
@@ -259,19 +259,19 @@ Module mDateTime
 
     Public Function SystemDay() As String
         Dim i As Integer
-        Dim i_SlashCount As Boolean
+        Dim b_PastFirstSlash As Boolean
         Dim TempDay As String
 
         i = 1
         ' Collects the characters between the first and second "/". "3/10/2020" gives "10".
         Do While i <= Len(DateTime.Today)
             If Mid(DateTime.Today, i, 1) = "/" Then
-                If i_SlashCount = True Then
+                If b_PastFirstSlash = True Then
                     Exit Do
                 Else
-                    i_SlashCount = True
+                    b_PastFirstSlash = True
                 End If
-            ElseIf i_SlashCount = True Then
+            ElseIf b_PastFirstSlash = True Then
                 TempDay = TempDay & Mid(DateTime.Today, i, 1)
             End If
             i = i + 1
@@ -282,9 +282,8 @@ Module mDateTime
     End Function
 
     ''' <summary>
-    ''' Each date is cut at its first space, so any time part is dropped, and then split on "/".
-    ''' The first field drives the month loop below, and the second is subtracted from or added
-    ''' to month lengths. Returns -1 when the checks below reject the pair.
+    ''' Each date, "M/d/yyyy", is cut at its first space, so any time part is dropped, and then
+    ''' split on "/" into month, day and year. Returns -1 when the checks below reject the pair.
     ''' </summary>
     Public Function DaysApart(ByVal OldDate As String, ByVal PresentDate As String) As Integer
         Dim i As Integer
@@ -331,9 +330,9 @@ Module mDateTime
                 sTemp = sTemp & Mid(sOldDate, i, 1)
                 Select Case k
                     Case 0
-                        OldDay = sTemp
-                    Case 1
                         OldMonth = sTemp
+                    Case 1
+                        OldDay = sTemp
                     Case 2
                         OldYear = sTemp
                 End Select
@@ -351,9 +350,9 @@ Module mDateTime
                 sTemp = sTemp & Mid(sPresentDate, i, 1)
                 Select Case k
                     Case 0
-                        CurrentDay = sTemp
-                    Case 1
                         CurrentMonth = sTemp
+                    Case 1
+                        CurrentDay = sTemp
                     Case 2
                         CurrentYear = sTemp
                 End Select
@@ -366,37 +365,36 @@ Module mDateTime
             Return -1
         ElseIf OldYear > CurrentYear Then
             Return -1
-        ElseIf (OldYear = CurrentYear) And (OldDay > CurrentDay) Then
+        ElseIf (OldYear = CurrentYear) And (OldMonth > CurrentMonth) Then
             Return -1
-        ElseIf (OldYear = CurrentYear) And (OldDay = CurrentDay) And (OldMonth > CurrentMonth) Then
+        ElseIf (OldYear = CurrentYear) And (OldMonth = CurrentMonth) And (OldDay > CurrentDay) Then
             Return -1
         End If
 
         Dim i_Month As Integer
-        Dim i_Day As Integer
+        Dim i_FirstMonth As Integer
         Dim i_Year As Integer
         Dim iTotalDays As Integer
         Dim bRunningTotal As Boolean
         Dim bFirstRun As Boolean
 
-        ' Counting starts at the old date's first field. After the first year, i_Month is
-        ' reset to 1, so later years start at 1.
-        i_Month = OldDay
+        ' Counting starts at the old date's month. After the first year, i_FirstMonth is reset
+        ' to 1, so later years start in January.
+        i_FirstMonth = OldMonth
         bFirstRun = True
 
         For i_Year = OldYear To CurrentYear
-            For i_Day = i_Month To 12
+            For i_Month = i_FirstMonth To 12
                 bRunningTotal = False
                 If i_Year = CurrentYear Then
-                    ' Reaching the present date's first field ends the count. The present
-                    ' second field is added, or only the difference when both dates share the
-                    ' first field and the year. For example, "3/10/2020" to "3/25/2020" gives
+                    ' Reaching the present month ends the count. The present day is added, or
+                    ' only the difference when both dates share the month and the year. For example, "3/10/2020" to "3/25/2020" gives
                     ' 25 - 10 = 15.
-                    If i_Day = CurrentDay Then
-                        If (CurrentDay = OldDay) And (CurrentYear = OldYear) Then
-                            iTotalDays = iTotalDays + (CurrentMonth - OldMonth)
+                    If i_Month = CurrentMonth Then
+                        If (CurrentMonth = OldMonth) And (CurrentYear = OldYear) Then
+                            iTotalDays = iTotalDays + (CurrentDay - OldDay)
                         Else
-                            iTotalDays = iTotalDays + CurrentMonth
+                            iTotalDays = iTotalDays + CurrentDay
                         End If
                         Return iTotalDays
                     Else
@@ -407,41 +405,41 @@ Module mDateTime
                 End If
 
                 If bRunningTotal = True Then
-                    Select Case i_Day
+                    Select Case i_Month
                         Case 1, 3, 5, 7, 8, 10, 12
 
-                            ' The first step counts only the length minus the old second
-                            ' field. Later steps add full lengths, with 2 counted as 29 in a
-                            ' leap year and 28 otherwise. For example, "3/10/2020" to
+                            ' The first month counts only its length minus the old day. Later
+                            ' months add full lengths, with February counted as 29 in a leap
+                            ' year and 28 otherwise. For example, "3/10/2020" to
                             ' "5/4/2020" gives (31 - 10) + 30 + 4 = 55.
                             If bFirstRun = False Then
                                 iTotalDays = iTotalDays + 31
                             Else
-                                iTotalDays = 31 - OldMonth
+                                iTotalDays = 31 - OldDay
                                 bFirstRun = False
                             End If
                         Case 2
                             If bFirstRun = False Then
                                 iTotalDays = iTotalDays + Date.DaysInMonth(i_Year, 2)
                             Else
-                                iTotalDays = Date.DaysInMonth(i_Year, 2) - OldMonth
+                                iTotalDays = Date.DaysInMonth(i_Year, 2) - OldDay
                                 bFirstRun = False
                             End If
                         Case 4, 6, 9, 11
                             If bFirstRun = False Then
                                 iTotalDays = iTotalDays + 30
                             Else
-                                iTotalDays = 30 - OldMonth
+                                iTotalDays = 30 - OldDay
                                 bFirstRun = False
                             End If
                     End Select
                 End If
 
             Next
-            i_Month = 1
+            i_FirstMonth = 1
         Next
 
-        ' Reached only when the present first field is never met in the loop, for example a
+        ' Reached only when the present month is never met in the loop, for example a
         ' value above 12. The running total is then returned.
         Return iTotalDays
     End Function

@@ -311,7 +311,7 @@ CalcErr:
         Dim n2 As Integer
         Dim j As Integer
         Dim k As Integer
-        Dim i_Shortest As Integer
+        Dim i_Longest As Integer
         Dim i_Position As Integer
         Dim i_Shortest2 As Integer
         Dim i_Position2 As Integer
@@ -388,26 +388,26 @@ CalcErr:
 
         'recreate list from longest date to shortest date
         For i = 1 To n
-            i_Shortest = 0
+            i_Longest = 0
             'Find Longest Time
             For k = 1 To n  'compare to that number of present items
                 ' Picks the largest remaining gap, so upcoming rows run from farthest away down to
                 ' today. Starting at 0 with >= still picks a 0-day entry, while used entries are
                 ' set to -1 and never match.
-                If CInt(a_Days2(k)) >= i_Shortest Then      'THIS IF STATEMENT SETS DIRECTION OF SORT
-                    i_Shortest = CInt(a_Days2(k))
+                If CInt(a_Days2(k)) >= i_Longest Then      'THIS IF STATEMENT SETS DIRECTION OF SORT
+                    i_Longest = CInt(a_Days2(k))
                     i_Position = k
                 End If
             Next
 
-            'Load Shortest Values to list
+            'Load Longest Values to list
             Me.MSFlexgrid.Rows += 1
             Me.MSFlexgrid.set_TextMatrix(Me.MSFlexgrid.Rows - 1, 1, a_Name2(i_Position))
             Me.MSFlexgrid.set_TextMatrix(Me.MSFlexgrid.Rows - 1, 2, a_Date2(i_Position))
             Me.MSFlexgrid.set_TextMatrix(Me.MSFlexgrid.Rows - 1, 3, CalculateAge(CInt(a_Year2(i_Position)), CInt(a_Month2(i_Position)), CInt(a_Day2(i_Position)), a_AD2(i_Position), CInt(SystemYear()), CInt(SystemMonth(False)), CInt(SystemDay()), True))
             ' Minus marks days until the birthday and plus marks days since. For a 20-day window,
             ' reading down the grid goes from -20 to -0, then from +1 to +20.
-            Me.MSFlexgrid.set_TextMatrix(Me.MSFlexgrid.Rows - 1, 4, "-" & i_Shortest)
+            Me.MSFlexgrid.set_TextMatrix(Me.MSFlexgrid.Rows - 1, 4, "-" & i_Longest)
 
             ' A gap of 0 means the birthday is today, so that row gets grey instead of the
             ' upcoming colour.

@@ -138,33 +138,33 @@ ErrorHandler:
 
         ' The day list starts at 1, so index + 1 is the day number. For example, day 31 with a
         ' switch to April (30 days) becomes 30.
-        Dim intDayHigh As Integer = Me.cboDay_1.SelectedIndex + 1
-        Dim i2 As Integer = Me.cboMonth_1.SelectedIndex + 1
+        Dim i_Day As Integer = Me.cboDay_1.SelectedIndex + 1
+        Dim i_NewMonth As Integer = Me.cboMonth_1.SelectedIndex + 1
         ' Only the month number is passed, so the day count does not follow the chosen year.
-        Dim daysInMonth As Integer = CInt(mDateTime.DaysInMonth(Me.cboMonth_1.SelectedIndex + 1))
+        Dim i_MaxDays As Integer = CInt(mDateTime.DaysInMonth(Me.cboMonth_1.SelectedIndex + 1))
         Me.cboDay_1.Items.Clear()
-        mCombobox.PopulateWithNumerics(Me.cboDay_1, 1, CInt(mDateTime.DaysInMonth(i2)), True)
+        mCombobox.PopulateWithNumerics(Me.cboDay_1, 1, CInt(mDateTime.DaysInMonth(i_NewMonth)), True)
 
-        If intDayHigh > daysInMonth Then
-            Me.cboDay_1.Text = CStr(daysInMonth)
+        If i_Day > i_MaxDays Then
+            Me.cboDay_1.Text = CStr(i_MaxDays)
         Else
-            Me.cboDay_1.Text = CStr(intDayHigh)
+            Me.cboDay_1.Text = CStr(i_Day)
         End If
     End Sub
 
     Private Sub cboMonth_2_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboMonth_2.SelectedIndexChanged
         If Me.b_FormLoading = True Then Exit Sub
 
-        Dim intDayHigh As Integer = CInt(Me.cboDay_2.Text)
-        Dim i2 As Integer = Me.cboMonth_2.SelectedIndex + 1
-        Dim daysInMonth As Integer = CInt(mDateTime.DaysInMonth(Me.cboMonth_2.SelectedIndex + 1))
+        Dim i_Day As Integer = CInt(Me.cboDay_2.Text)
+        Dim i_NewMonth As Integer = Me.cboMonth_2.SelectedIndex + 1
+        Dim i_MaxDays As Integer = CInt(mDateTime.DaysInMonth(Me.cboMonth_2.SelectedIndex + 1))
         Me.cboDay_2.Items.Clear()
-        mCombobox.PopulateWithNumerics(Me.cboDay_2, 1, CInt(mDateTime.DaysInMonth(i2)), True)
+        mCombobox.PopulateWithNumerics(Me.cboDay_2, 1, CInt(mDateTime.DaysInMonth(i_NewMonth)), True)
 
-        If intDayHigh > daysInMonth Then
-            Me.cboDay_2.Text = CStr(daysInMonth)
+        If i_Day > i_MaxDays Then
+            Me.cboDay_2.Text = CStr(i_MaxDays)
         Else
-            Me.cboDay_2.Text = CStr(intDayHigh)
+            Me.cboDay_2.Text = CStr(i_Day)
         End If
     End Sub
     Private Sub frmMain_Basic_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _

@@ -54,7 +54,7 @@ Public Class frmProfile
 
     Private Sub lstBirthday_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstBirthday.SelectedIndexChanged
 
-        Dim s_RecordNumber As Object
+        Dim o_RecordNumber As Object
         Dim s_Name As String
         Dim n_RecordNumber As Integer
 
@@ -66,17 +66,17 @@ Public Class frmProfile
         ClearAllTextFields()
 
         '         ListBox              BoolCheck
-        s_RecordNumber = RecordExists((s_Name), True)
+        o_RecordNumber = RecordExists((s_Name), True)
 
 
 
         ' RecordExists returns -1 when no record matches, so the fields stay cleared.
-        If s_RecordNumber = -1 Then
+        If o_RecordNumber = -1 Then
             'Error!
         Else
             'No Error
 
-            n_RecordNumber = s_RecordNumber
+            n_RecordNumber = o_RecordNumber
 
             'INDIVIDUAL OR ORGANIZATION
             If BIRD(n_RecordNumber).Name_IO = "I" Then
@@ -213,7 +213,7 @@ Public Class frmProfile
     'Add new name, if name already exists, update it!
     Private Sub lblSave_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblSave.LinkClicked
 
-        Dim s_RecordNumber As Object
+        Dim o_RecordNumber As Object
         Dim n_RecordNumber As Integer
 
         Dim s_FirstName As String = txtFirst.Text
@@ -244,16 +244,16 @@ Public Class frmProfile
             s_NotesName = Trim(s_Organization)
         End If
 
-        s_RecordNumber = RecordExists(s_Name, True)
+        o_RecordNumber = RecordExists(s_Name, True)
 
         'Not found then create new
-        If s_RecordNumber = -1 Then
+        If o_RecordNumber = -1 Then
             ' Records are stored from index 1, so a new record goes one past the current bound.
             BIR_DIAG.UBound = BIR_DIAG.UBound + 1
-            s_RecordNumber = BIR_DIAG.UBound
+            o_RecordNumber = BIR_DIAG.UBound
         End If
 
-        n_RecordNumber = s_RecordNumber
+        n_RecordNumber = o_RecordNumber
 
         'NAME
         If s_IO = "I" Then
@@ -368,7 +368,7 @@ Public Class frmProfile
     'Delete Selected Record
     Private Sub lblDelete_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblDelete.LinkClicked
 
-        Dim s_RecordNumber As Object
+        Dim o_RecordNumber As Object
 
         ' With nothing selected, SelectedItem is Nothing, which VB treats as equal to
         ' String.Empty.
@@ -376,11 +376,11 @@ Public Class frmProfile
             Exit Sub
         End If
 
-        s_RecordNumber = RecordExists(lstBirthday.SelectedItem, False)
+        o_RecordNumber = RecordExists(lstBirthday.SelectedItem, False)
 
-        If s_RecordNumber > -1 Then
+        If o_RecordNumber > -1 Then
             'Record found, delete
-            DeleteRecord(s_RecordNumber)
+            DeleteRecord(o_RecordNumber)
 
             'Save deleted data
             SaveData(False)

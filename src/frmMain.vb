@@ -179,14 +179,14 @@ CalcErr:
 
         'for testing code
         cboMonth_1.SelectedIndex = 8
-        cboDay_1.Text = CStr(31)
-        cboYear_1.Text = CStr(1975)
+        cboDay_1.Text = "31"
+        cboYear_1.Text = "1975"
         cbo_AD_1.Text = "AD"
 
         'for testing code
         cboMonth_2.SelectedIndex = 2
-        cboDay_2.Text = CStr(28)
-        cboYear_2.Text = CStr(2008)
+        cboDay_2.Text = "28"
+        cboYear_2.Text = "2008"
         cbo_AD_2.Text = "AD"
 
     End Sub
@@ -196,9 +196,9 @@ CalcErr:
         If b_FormLoading = True Then Exit Sub
         ' Item 0 of the day list is day 1, so index + 1 is the day number. It is read before
         ' Items.Clear resets the selection.
-        Dim i_Day As Integer = CInt(cboDay_1.SelectedIndex + 1)
-        Dim i_NewMonth As Integer = CInt(cboMonth_1.SelectedIndex + 1)
-        Dim i_MaxDays As Integer = CInt((DaysInMonth(cboMonth_1.SelectedIndex + 1)))
+        Dim i_Day As Integer = cboDay_1.SelectedIndex + 1
+        Dim i_NewMonth As Integer = cboMonth_1.SelectedIndex + 1
+        Dim i_MaxDays As Integer = CInt(DaysInMonth(cboMonth_1.SelectedIndex + 1))
 
         cboDay_1.Items.Clear()
         PopulateWithNumerics(cboDay_1, 1, CInt(DaysInMonth(i_NewMonth)), True)
@@ -217,8 +217,8 @@ CalcErr:
         ' The day list starts at 1, so its text and index + 1 give the same day number. It is read
         ' before Items.Clear resets it.
         Dim i_Day As Integer = CInt(cboDay_2.Text)
-        Dim i_NewMonth As Integer = CInt(cboMonth_2.SelectedIndex + 1)
-        Dim i_MaxDays As Integer = CInt((DaysInMonth(cboMonth_2.SelectedIndex + 1)))
+        Dim i_NewMonth As Integer = cboMonth_2.SelectedIndex + 1
+        Dim i_MaxDays As Integer = CInt(DaysInMonth(cboMonth_2.SelectedIndex + 1))
 
         cboDay_2.Items.Clear()
         PopulateWithNumerics(cboDay_2, 1, CInt(DaysInMonth(i_NewMonth)), True)
@@ -283,24 +283,24 @@ CalcErr:
         'populate MSFlexGrid with Profiles with Birthday within next X days
 
         Dim i As Integer
-        Dim a_Name2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Date2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Available2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Days2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Year2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Month2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Day2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_AD2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Bold2() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Name() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Date() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Available() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Days() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Year() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Month() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Day() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_AD() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
-        Dim a_Bold() As String = New String((Birthdays.BIR_DIAG.UBound)) {}
+        Dim a_Name2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Date2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Available2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Days2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Year2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Month2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Day2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_AD2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Bold2(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Name(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Date(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Available(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Days(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Year(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Month(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Day(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_AD(Birthdays.BIR_DIAG.UBound) As String
+        Dim a_Bold(Birthdays.BIR_DIAG.UBound) As String
         Dim i_Days As Integer
         Dim i_YearDays As Integer
         Dim s_Name As String
@@ -464,7 +464,7 @@ CalcErr:
 
             End If
             ' This must come after the colouring test above, which still reads the real gap.
-            a_Days2(i_Position) = CStr(-1)       'reset item in list so same item not chosen again
+            a_Days2(i_Position) = "-1"       'reset item in list so same item not chosen again
 
         Next
 
@@ -514,7 +514,7 @@ CalcErr:
                     End With
                 Next
             End If
-            a_Days(i_Position2) = CStr(999)       'reset item in list so same item not chosen again
+            a_Days(i_Position2) = "999"       'reset item in list so same item not chosen again
         Next
 
 

@@ -77,7 +77,7 @@ Public Class frmMain_Basic
         mCombobox.PopulateWithNumerics(Me.cboYear_2, 0, 9999, True)
 
         'Set form defaults
-        Me.cboMonth_2.SelectedIndex = CInt(CDbl(mDateTime.SystemMonth(False)) - 1)
+        Me.cboMonth_2.SelectedIndex = CInt(mDateTime.SystemMonth(False)) - 1
         Me.cboDay_2.Text = mDateTime.SystemDay()
         Me.cboYear_2.Text = mDateTime.SystemYear()
         Me.cbo_AD_2.Text = "AD"
@@ -85,11 +85,11 @@ Public Class frmMain_Basic
 
         ' These keys must match the ones written in the Closing handler. The month is stored as
         ' its index, with 0 as the default.
-        Me.cboMonth_1.SelectedIndex = CInt(GetSetting("Jalveto", "AgeCalcMaster", "cboMonth_1", CStr(0)))
+        Me.cboMonth_1.SelectedIndex = CInt(GetSetting("Jalveto", "AgeCalcMaster", "cboMonth_1", "0"))
         ' The day list is rebuilt for the restored month, so the saved day below is found in it.
         Me.cboDay_1.Items.Clear()
         mCombobox.PopulateWithNumerics(Me.cboDay_1, 1, CInt(mDateTime.DaysInMonth(Me.cboMonth_1.SelectedIndex + 1)), True)
-        Me.cboDay_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cboDay_1", CStr(1))
+        Me.cboDay_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cboDay_1", "1")
         Me.cboYear_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cboYear_1", mDateTime.SystemYear())
         Me.cbo_AD_1.Text = GetSetting("Jalveto", "AgeCalcMaster", "cbo_AD_1", "AD")
 
@@ -122,12 +122,12 @@ ErrorHandler:
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Me.cboMonth_1.SelectedIndex = 8
-        Me.cboDay_1.Text = CStr(31)
-        Me.cboYear_1.Text = CStr(1975)
+        Me.cboDay_1.Text = "31"
+        Me.cboYear_1.Text = "1975"
         Me.cbo_AD_1.Text = "AD"
         Me.cboMonth_2.SelectedIndex = 2
-        Me.cboDay_2.Text = CStr(28)
-        Me.cboYear_2.Text = CStr(2008)
+        Me.cboDay_2.Text = "28"
+        Me.cboYear_2.Text = "2008"
         Me.cbo_AD_2.Text = "AD"
     End Sub
 

@@ -42,7 +42,7 @@ Public Class frmProfile
         End If
 
         'Write to file
-        Save((SaveFileDialog.FileName), s_Text)
+        Save(SaveFileDialog.FileName, s_Text)
 
         'Open file in default program
         _Open(SaveFileDialog.FileName)
@@ -66,7 +66,7 @@ Public Class frmProfile
         ClearAllTextFields()
 
         '         ListBox              BoolCheck
-        o_RecordNumber = RecordExists((s_Name), True)
+        o_RecordNumber = RecordExists(s_Name, True)
 
 
 
@@ -330,7 +330,6 @@ Public Class frmProfile
     Private Sub lblDeleteAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblDeleteAll.LinkClicked
 
         Dim n_Loop As Integer
-        Dim n_Ubound As Integer
         Dim n_DelUbound As Integer
         Dim s_Answer As String
 
@@ -346,8 +345,7 @@ Public Class frmProfile
         ' records 1 through this value are each passed to DeleteRecord.
         n_DelUbound = BIR_DIAG.UBound
 
-        n_Ubound = n_DelUbound
-        For n_Loop = 1 To n_Ubound
+        For n_Loop = 1 To n_DelUbound
 
             'Delete record
             DeleteRecord(n_Loop)
@@ -402,7 +400,6 @@ Public Class frmProfile
     Private Sub Populate_Listbox()
 
         Dim n_Loop As Integer
-        Dim s_A As String
 
         'Clear listbox
         lstBirthday.Items.Clear()

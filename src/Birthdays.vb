@@ -3,7 +3,7 @@ Partial Module Birthdays
 
     End Sub
 
-    Public BIRD(99) As BirthdaysData
+    Public BIRD(BirthdaysDiagnostics.UBoundMax) As BirthdaysData
     Public BirthP As BirthdaysProfile
     Public BIR_DIAG As BirthdaysDiagnostics
     Public BirthApp As BirthWithApplication
@@ -31,7 +31,7 @@ Partial Module Birthdays
 
         ' Leaves spare room for records added after loading. For example, 50 fields give CInt(2) +
         ' 9999, so the top index is 10001.
-        ReDim BIRD(CInt(FieldCount / 25) + 9999)
+        ReDim BIRD(CInt(FieldCount / BirthdaysDiagnostics.LastFillerField) + 9999)
         ' Records start at index 1, and slot 0 is never used.
         BIR_DIAG.LBound = 1
         BIR_DIAG.UBound = 0
@@ -90,7 +90,7 @@ Partial Module Birthdays
                 ' Each record spans 25 fields, but only the first 18 are kept. Fields 19 to 25 are
                 ' skipped and the position restarts here, so the field order must match SaveData
                 ' exactly.
-                Case 25
+                Case BirthdaysDiagnostics.LastFillerField
                     Position = 0
                 Case Else
             End Select
@@ -138,7 +138,7 @@ Partial Module Birthdays
 
                 ' These 7 separators add empty fields 19 to 25. Each record then has 24
                 ' separators, which gives the 25 fields LoadData expects.
-                For b = 19 To 25
+                For b = BirthdaysDiagnostics.LastDataField + 1 To BirthdaysDiagnostics.LastFillerField
                     BIR_DIAG.Buffer &= "^"
                 Next
 

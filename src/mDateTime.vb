@@ -388,8 +388,8 @@ Module mDateTime
                 bRunningTotal = False
                 If i_Year = CurrentYear Then
                     ' Reaching the present month ends the count. The present day is added, or
-                    ' only the difference when both dates share the month and the year. For example, "3/10/2020" to "3/25/2020" gives
-                    ' 25 - 10 = 15.
+                    ' only the difference when both dates share the month and the year. For
+                    ' example, "3/10/2020" to "3/25/2020" gives 25 - 10 = 15.
                     If i_Month = CurrentMonth Then
                         If (CurrentMonth = OldMonth) And (CurrentYear = OldYear) Then
                             iTotalDays = iTotalDays + (CurrentDay - OldDay)
